@@ -98,4 +98,33 @@ namespace RalvaRia
             GC.SuppressFinalize(this);
         }
     }
+
+    [ComImport, 
+     Guid("DD54E498-76B4-4614-A03C-0A39AB8791B3"), 
+     InterfaceType(ComInterfaceType.InterfaceIsIDispatch), 
+     TypeLibType((short) 0x1000)]
+    public interface _IZenlanoHistogramEvents
+    {
+    }
+
+    [ComEventInterface(typeof(_IZenlanoHistogramEvents), typeof(_IZenlanoHistogramEvents_EventProvider)), 
+     TypeLibType((short) 0x10), 
+     ComVisible(false)]
+    public interface _IZenlanoHistogramEvents_Event
+    {
+    }
+
+    /// <summary>
+    /// The interface the ActiveX wrapper holds: IZenlanoHistogram plus the per-channel results and
+    /// the 3D graph. Its IID and dispatch numbers are not in this source, so it is declared
+    /// without ComImport. GetErrReport is declared again under the parameter name the wrapper
+    /// passes.
+    /// </summary>
+    public interface IZenlanoHistogram2 : IZenlanoHistogram
+    {
+        new void GetErrReport(out int errRep);
+        void GetResult2([In] int lCh, [In, MarshalAs(UnmanagedType.IUnknown)] object pIFvResult);
+        void GetResultTable2([In] int lCh, [In, MarshalAs(UnmanagedType.IUnknown)] object pIFvResult);
+        void Show3DGraph([In, MarshalAs(UnmanagedType.IUnknown)] object pIZenlanoImage);
+    }
 }

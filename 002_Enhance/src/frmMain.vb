@@ -257,7 +257,6 @@ Partial Public Class frmMain
         Me.AxZenlanoEnhance1.SetCurve(0, 255)
         Me.AxZenlanoEnhance1.SetCurve(128, 0)
         Me.AxZenlanoEnhance1.SetCurve(255, 255)
-        Me.AxZenlanoEnhance1.SetCurve(255, 128)
 
         '速度調査
         Me.AxZenlanoPerformanceCounter1.StartCount()

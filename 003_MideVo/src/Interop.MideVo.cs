@@ -109,4 +109,26 @@ namespace MideVo
 		[MethodImpl(MethodImplOptions.InternalCall)]
 		void GetErrReport(ref int lpErrorCode);
 	}
+
+	[Guid("6E36EF35-6EE0-43B4-A0A8-AEB08DD6B14A")]
+	[InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
+	[TypeLibType(TypeLibTypeFlags.FDispatchable)]
+	[ComImport]
+	public interface _IZenlanoPerformanceCounterEvents
+	{
+	}
+
+	[ComEventInterface(typeof(_IZenlanoPerformanceCounterEvents), typeof(_IZenlanoPerformanceCounterEvents_EventProvider))]
+	[TypeLibType(TypeLibTypeFlags.FHidden)]
+	[ComVisible(false)]
+	public interface _IZenlanoPerformanceCounterEvents_Event
+	{
+	}
+
+	[CoClass(typeof(ZenlanoPerformanceCounterClass))]
+	[Guid("7664B292-AF82-457B-A9F0-D573AE6BE365")]
+	[ComImport]
+	public interface ZenlanoPerformanceCounter : IZenlanoPerformanceCounter, _IZenlanoPerformanceCounterEvents_Event
+	{
+	}
 }

@@ -12,7 +12,7 @@ namespace AxMideVo
     /// </summary>
     [System.Windows.Forms.AxHost.ClsidAttribute("{25ec6c99-2f1e-4823-9fe8-3e5e23a412e7}")]
     [System.ComponentModel.DesignTimeVisible(true)]
-    public class AxZenlanoPerformanceCounter : System.Windows.Forms.AxHost
+    public class AxZenlanoPerformanceCounter : Stubs.AxHost
     {
         
         private MideVo.IZenlanoPerformanceCounter ocx;
