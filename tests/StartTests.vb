@@ -36,7 +36,9 @@ Public Class StartTests
                 End Using
                 Threading.Thread.Sleep(500)
             Next
-            Assert.That(program.WaitForExit(10000), Iz.True, "the program is still running")
+            Dim ended = program.WaitForExit(10000)
+            If Not ended Then program.Kill()
+            Assert.That(ended, Iz.True, "the program is still running")
             Assert.That(program.ExitCode, Iz.EqualTo(0))
         End Using
     End Sub
