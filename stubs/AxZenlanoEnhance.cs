@@ -91,7 +91,7 @@ namespace AxFVXCOMENHANCELib
         /// </summary>
         public void Equalization(object pIZenlanoImageSrc, object pIZenlanoImageDst)
         {
-            int[] counts = ((AxZenlanoImage) pIZenlanoImageSrc).Histogram(this.Area((AxZenlanoImage) pIZenlanoImageSrc));
+            int[] counts = this.AreaHistogram(pIZenlanoImageSrc);
             int[] cumulative = new int[256];
             for (int level = 0, sum = 0; level < 256; level++)
             {
@@ -110,7 +110,7 @@ namespace AxFVXCOMENHANCELib
         /// </summary>
         public void Normalization(object pIZenlanoImageSrc, object pIZenlanoImageDst, int lLevel)
         {
-            int[] counts = ((AxZenlanoImage) pIZenlanoImageSrc).Histogram(this.Area((AxZenlanoImage) pIZenlanoImageSrc));
+            int[] counts = this.AreaHistogram(pIZenlanoImageSrc);
             int low = Array.FindIndex(counts, count => count > lLevel);
             int high = Array.FindLastIndex(counts, count => count > lLevel);
             this.SetWholeCurve(level => low >= high ? level : (level - low) * 255.0 / (high - low));
@@ -199,6 +199,12 @@ namespace AxFVXCOMENHANCELib
         private static byte Clamp(double level)
         {
             return (byte) Math.Max(0, Math.Min(255, Math.Round(level)));
+        }
+
+        private int[] AreaHistogram(object pIZenlanoImage)
+        {
+            AxZenlanoImage image = (AxZenlanoImage) pIZenlanoImage;
+            return image.Histogram(this.Area(image));
         }
 
         private Rectangle Area(AxZenlanoImage image)

@@ -21,9 +21,8 @@ namespace AxFVXCOMFILEACCESSLib
 
         public void LoadBitmap(object pIZenlanoImage)
         {
-            byte[] file;
             this.errorCode = 1;
-            file = File.ReadAllBytes(this.FilePath);
+            byte[] file = File.ReadAllBytes(this.FilePath);
             this.errorCode = 2;
             if (file.Length < 54 || file[0] != 'B' || file[1] != 'M')
             {

@@ -103,9 +103,12 @@ Public Class CurveTests
         Assert.That(Image1, Iz.EqualTo({50, 50, 60, 60, 200}))
         Assert.That(frm.txtTime.Text, Iz.EqualTo("0"))
 
+        Dialogs.Run(Sub() frm.btnNormalization.PerformClick(), Dialogs.Type("2"))
+        Assert.That(Image1, Iz.EqualTo({50, 50, 60, 60, 200}), "no level is above the count")
+        Assert.That(frm.txtTime.Text, Does.EndWith("ms"))
+
         Dialogs.Run(Sub() frm.btnNormalization.PerformClick(), Dialogs.Type("1"))
         Assert.That(Image1, Iz.EqualTo({0, 0, 255, 255, 255}))
-        Assert.That(frm.txtTime.Text, Does.EndWith("ms"))
     End Sub
 
     <Test>

@@ -2,7 +2,8 @@ Imports System.Reflection
 
 ''' <summary>
 ''' Answers, in order, the modal dialogs that an action opens, as a user would: each answer gets
-''' the next dialog that shows. Dialogs still open after 10 seconds are cancelled and fail the test.
+''' the next dialog that shows, the dialogs an answer opens included. Dialogs still open after 10
+''' seconds are cancelled and fail the test.
 ''' </summary>
 Friend Class Dialogs
     Private ReadOnly answers As New Queue(Of Action(Of Form))
@@ -38,9 +39,9 @@ Friend Class Dialogs
         Dim unanswered = open.LastOrDefault(Function(f) Not answered.Contains(f))
         If unanswered Is Nothing OrElse answers.Count = 0 Then Return
         answered.Add(unanswered)
-        timer.Stop()
-        answers.Dequeue()(unanswered)
-        timer.Start()
+        ' Answered from the message loop, so that the timer goes on answering the dialogs the
+        ' answer itself opens.
+        unanswered.BeginInvoke(answers.Dequeue(), unanswered)
     End Sub
 
     ''' <summary>Clicks the button that shows this text.</summary>

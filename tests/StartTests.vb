@@ -5,7 +5,13 @@ Public Class StartTests
 
     <Test>
     Public Sub AnExistingConfigurationOpensTheCameraAndShowsATestGrab()
-        StartWithCamera()
+        Dim conf = Path.Combine(folder, "browsed.conf")
+        File.WriteAllText(conf, "")
+        Start(Sub(dialog)
+                  Dialogs.Click("参照...")(dialog)
+                  Dialogs.Click("OK")(dialog)
+              End Sub,
+              Dialogs.ChooseFile(conf))
 
         Assert.That(frm.btnGrab.Enabled, Iz.True)
         Assert.That({frm.AxZenlanoImage1.ImageWidth, frm.AxZenlanoImage1.ImageHeight}, Iz.EqualTo({640, 480}))

@@ -3,7 +3,8 @@ Public Class frmSelectVideoConfFile
     Public strVideoConfFilePath As String 'VideoConfファイルのパス
 
     Private Sub btnBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrowse.Click
-        'ファイルの選択
+        '起動時のディレクトリから選択する
+        Me.OpenFileDialog1.InitialDirectory = System.IO.Directory.GetCurrentDirectory()
         If Me.OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Me.txtVideoConfFile.Text = Me.OpenFileDialog1.FileName
         End If
