@@ -158,7 +158,10 @@ namespace AxFVXCOMENHANCELib
                 {
                     this.InitCurve();
                 }
-                this.CurveFromPoints();
+                else
+                {
+                    this.CurveFromPoints();
+                }
                 cancel = 1;
             }
         }
