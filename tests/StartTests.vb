@@ -29,6 +29,7 @@ Public Class StartTests
         Start(Dialogs.Type(Path.Combine(folder, "missing.conf")), Dialogs.Message(messages))
         Assert.That(messages, Iz.EqualTo({"エラー: キャプチャボードのオープンに失敗しました｡ ErrCode = 1" & vbCrLf & "画像ファイルのみの利用になります。"}))
         Assert.That(frm.btnGrab.Enabled, Iz.False)
+        Assert.That(frm.AxZenlanoDisplayEx1.Picture.Size, Iz.EqualTo(New Size(512, 480)))
     End Sub
 
     <Test>

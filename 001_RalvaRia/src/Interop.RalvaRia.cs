@@ -93,8 +93,16 @@ namespace RalvaRia
 
         public void Dispose()
         {
-            // Only finalization is suppressed here; the connection point and sink list are left as
-            // they are.
+            // Unadvises every sink and releases the connection point that Init found.
+            if (this.m_ConnectionPoint != null)
+            {
+                foreach (_IZenlanoHistogramEvents_SinkHelper helper in this.m_aEventSinkHelpers)
+                {
+                    this.m_ConnectionPoint.Unadvise(helper.m_dwCookie);
+                }
+                Marshal.ReleaseComObject(this.m_ConnectionPoint);
+                this.m_ConnectionPoint = null;
+            }
             GC.SuppressFinalize(this);
         }
     }

@@ -27,8 +27,8 @@ Partial Public Class frmMain
     End Sub
     ''' <summary>
     ''' Startup order is licence, video configuration file, OpenDevice, a test grab, then the
-    ''' display. Declining the licence ends the program. A failure in either video step returns
-    ''' before CreateDisplay and the first DrawImage, and leaves grabbing disabled.
+    ''' display. Declining the licence ends the program. A failure in either video step skips to
+    ''' CreateDisplay and the first DrawImage, and leaves grabbing disabled.
     ''' </summary>
     Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim fVideoConf As New frmSelectVideoConfFile
@@ -67,8 +67,9 @@ Partial Public Class frmMain
                     Me.AxZenlanoVideo1.GetErrReport(bErr)
                     MsgBox("キャプチャボードのオープンに失敗しました｡ ErrCode = " & bErr.ToString & vbCrLf & _
                     "画像ファイルのみの利用になります。", MsgBoxStyle.Exclamation, "エラー")
-                    Exit Sub
+                    GoTo InitDisplay
                 End Try
+                m_blnVideoOpened = True
 
                 System.Threading.Thread.Sleep(350)
 
@@ -77,18 +78,17 @@ Partial Public Class frmMain
 
                 'ビデオ取り込みのテスト
                 Try
-                    ' m_blnVideoOpened and btnGrab are set only after this test grab succeeds, so
-                    ' FormClosed calls CloseDevice only in that case.
+                    ' btnGrab is enabled only after this test grab succeeds; FormClosed closes the
+                    ' opened device either way.
                     Me.AxZenlanoVideo1.GrabSync(Me.AxZenlanoImage1.GetOcx())
 
                 Catch exp As Exception
                     Me.AxZenlanoVideo1.GetErrReport(bErr)
                     MsgBox("ビデオの取込に失敗しました｡ ErrCode = " & bErr.ToString & vbCrLf & _
                     "画像ファイルのみの利用になります。", MsgBoxStyle.Exclamation, "エラー")
-                    Exit Sub
+                    GoTo InitDisplay
                 End Try
 
-                m_blnVideoOpened = True
                 Me.btnGrab.Enabled = True
 
             End If
@@ -97,7 +97,7 @@ Partial Public Class frmMain
         End If
 
         '起動時に描画先のデバイスコンテキストを作成します｡
-
+InitDisplay:
         Me.AxZenlanoDisplayEx1.CreateDisplay()
         Me.AxZenlanoDisplayEx1.DrawImage(Me.AxZenlanoImage1.GetOcx())
     End Sub

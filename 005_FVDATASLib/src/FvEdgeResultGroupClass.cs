@@ -75,8 +75,10 @@ namespace FVDATASLib
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         extern void IFvEdgeResultGroup._GetData([In] int Index, [In, MarshalAs(UnmanagedType.Interface)] FvEdgeResult pIFvEdgeResult);
         /// <summary>
-        /// Count is reachable only through the IFvEdgeResultGroup interface, not on the class.
+        /// Count is reachable only through IFvEdgeResultGroup and IFvEdgeResultGroup2, not on the
+        /// class.
         /// </summary>
         extern int IFvEdgeResultGroup.Count { [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] get; }
+        extern int IFvEdgeResultGroup2.Count { [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] get; }
     }
 }

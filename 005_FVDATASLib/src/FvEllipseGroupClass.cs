@@ -69,8 +69,9 @@ namespace FVDATASLib
         [return: MarshalAs(UnmanagedType.CustomMarshaler, MarshalType = "System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, CustomMarshalers, Version=2.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")]
         extern IEnumerator IFvEllipseGroup.GetEnumerator();
         /// <summary>
-        /// Count is exposed only through IFvEllipseGroup.
+        /// Count is exposed only through IFvEllipseGroup and IFvEllipseGroup2.
         /// </summary>
         extern int IFvEllipseGroup.Count { [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] get; }
+        extern int IFvEllipseGroup2.Count { [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] get; }
     }
 }

@@ -71,8 +71,9 @@ namespace FVDATASLib
         [return: MarshalAs(UnmanagedType.CustomMarshaler, MarshalType = "System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, CustomMarshalers, Version=2.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")]
         extern IEnumerator IFvHoughResultGroup.GetEnumerator();
         /// <summary>
-        /// Count is available only through IFvHoughResultGroup.
+        /// Count is available only through IFvHoughResultGroup and IFvHoughResultGroup2.
         /// </summary>
         extern int IFvHoughResultGroup.Count { [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] get; }
+        extern int IFvHoughResultGroup2.Count { [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] get; }
     }
 }

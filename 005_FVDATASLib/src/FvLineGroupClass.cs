@@ -69,8 +69,9 @@ namespace FVDATASLib
         [return: MarshalAs(UnmanagedType.CustomMarshaler, MarshalType = "System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, CustomMarshalers, Version=2.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")]
         extern IEnumerator IFvLineGroup.GetEnumerator();
         /// <summary>
-        /// Count is exposed only through IFvLineGroup.
+        /// Count is exposed only through IFvLineGroup and IFvLineGroup2.
         /// </summary>
         extern int IFvLineGroup.Count { [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] get; }
+        extern int IFvLineGroup2.Count { [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] get; }
     }
 }

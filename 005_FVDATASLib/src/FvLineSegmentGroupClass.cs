@@ -66,9 +66,10 @@ namespace FVDATASLib
         [MethodImpl(MethodImplOptions.InternalCall)]
         extern void IFvLineSegmentGroup.Add([In, MarshalAs(UnmanagedType.Interface)] FvLineSegment pLineSegment, [In] int Index);
         /// <summary>
-        /// Count is exposed only through the interface, not on the class.
+        /// Count is exposed only through the interfaces, not on the class.
         /// </summary>
         extern int IFvLineSegmentGroup.Count { [MethodImpl(MethodImplOptions.InternalCall)] get; }
+        extern int IFvLineSegmentGroup2.Count { [MethodImpl(MethodImplOptions.InternalCall)] get; }
         [MethodImpl(MethodImplOptions.InternalCall)]
         extern void IFvLineSegmentGroup.Clear([In] int Index);
         [MethodImpl(MethodImplOptions.InternalCall)]

@@ -55,9 +55,10 @@ namespace FVDATASLib
         [MethodImpl(MethodImplOptions.InternalCall)]
         extern void IFvPointGroup.Add([In, MarshalAs(UnmanagedType.Interface)] FvPoint pPoint, [In] int Index);
         /// <summary>
-        /// Count is available only through the interface.
+        /// Count is available only through the interfaces.
         /// </summary>
         extern int IFvPointGroup.Count { [MethodImpl(MethodImplOptions.InternalCall)] get; }
+        extern int IFvPointGroup2.Count { [MethodImpl(MethodImplOptions.InternalCall)] get; }
         [MethodImpl(MethodImplOptions.InternalCall)]
         extern void IFvPointGroup.Clear([In] int Index);
         [MethodImpl(MethodImplOptions.InternalCall)]

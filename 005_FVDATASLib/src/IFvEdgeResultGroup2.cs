@@ -17,6 +17,8 @@ namespace FVDATASLib
         object Item([In, MarshalAs(UnmanagedType.Struct)] object Index);
         [MethodImpl(MethodImplOptions.InternalCall), DispId(2)]
         void Add([In, MarshalAs(UnmanagedType.Interface)] FvEdgeResult pEdgeResult, [In] int Index = -1);
+        [DispId(3)]
+        int Count { [MethodImpl(MethodImplOptions.InternalCall), DispId(3)] get; }
         [MethodImpl(MethodImplOptions.InternalCall), DispId(4)]
         void Clear([In] int Index = -1);
         [MethodImpl(MethodImplOptions.InternalCall), DispId(5)]

@@ -26,6 +26,8 @@ namespace FVDATASLib
         /// </summary>
         [DispId(2), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         void Add([In, MarshalAs(UnmanagedType.Interface)] FvPoint pPoint, [In, Optional, DefaultParameterValue(-1)] int Index);
+        [DispId(3)]
+        int Count { [DispId(3), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] get; }
         [DispId(4), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         void Clear([In, Optional, DefaultParameterValue(-1)] int Index);
         [DispId(5), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]

@@ -7,8 +7,8 @@ namespace FVDATASLib
     using System.Runtime.InteropServices;
 
     /// <summary>
-    /// Third version; DefaultMember moves the late-bound indexer to Item3. Count is not redeclared,
-    /// so it is reached through the base interfaces.
+    /// Third version; DefaultMember moves the late-bound indexer to Item3. Each base member, Count
+    /// included, is redeclared so that the later ones keep their vtable slots.
     /// </summary>
     [ComImport, Guid("F7C1F4FC-D4CF-4E55-BD2F-06B570BD3D11"), TypeLibType(0x1040), DefaultMember("Item3")]
     public interface IFvRectangleGroup3 : IFvRectangleGroup2, IEnumerable
@@ -18,6 +18,8 @@ namespace FVDATASLib
         new object Item([In, MarshalAs(UnmanagedType.Struct)] object Index);
         [DispId(2), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         new void Add([In, MarshalAs(UnmanagedType.Interface)] IFvRectangle pRectangle, [In, Optional, DefaultParameterValue(-1)] int Index);
+        [DispId(3)]
+        new int Count { [DispId(3), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] get; }
         [DispId(4), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         new void Clear([In, Optional, DefaultParameterValue(-1)] int Index);
         [DispId(5), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]

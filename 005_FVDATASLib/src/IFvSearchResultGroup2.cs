@@ -8,7 +8,6 @@ namespace FVDATASLib
 
     /// <summary>
     /// Redeclares the base members to keep vtable order, then adds Item2 as the default member.
-    /// Count is inherited, not redeclared.
     /// </summary>
     [ComImport, Guid("431FE93A-A2FD-4138-A650-C5D086699076"), TypeLibType(0x1040), DefaultMember("Item2")]
     public interface IFvSearchResultGroup2 : IFvSearchResultGroup, IEnumerable
@@ -18,6 +17,8 @@ namespace FVDATASLib
         new object Item([In, MarshalAs(UnmanagedType.Struct)] object Index);
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(2)]
         new void Add([In, MarshalAs(UnmanagedType.Interface)] FvSearchResult pSearchResult, [In, Optional, DefaultParameterValue(-1)] int Index);
+        [DispId(3)]
+        new int Count { [DispId(3), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] get; }
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(4)]
         new void Clear([In, Optional, DefaultParameterValue(-1)] int Index);
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(5)]

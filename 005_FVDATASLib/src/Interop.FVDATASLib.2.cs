@@ -34,6 +34,13 @@ namespace FVDATASLib {
         [MethodImpl(MethodImplOptions.InternalCall)]
         void Add([In()] [MarshalAs(UnmanagedType.Interface)] FvEllipse pEllipse, [In()] int Index = -1);
 
+        [DispIdAttribute(3)]
+        int Count {
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [DispIdAttribute(3)]
+            get;
+        }
+
         /// <summary>
         /// Index defaults to -1 when omitted, just as in Add. The native side decides which items
         /// that value clears.
@@ -177,6 +184,13 @@ namespace FVDATASLib {
         [MethodImpl(MethodImplOptions.InternalCall)]
         new void Add([In()] [MarshalAs(UnmanagedType.Interface)] FvHoughResult pHoughResult, [In()] int Index = -1);
 
+        [DispIdAttribute(3)]
+        new int Count {
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [DispIdAttribute(3)]
+            get;
+        }
+
         [DispIdAttribute(4)]
         [MethodImpl(MethodImplOptions.InternalCall)]
         new void Clear([In()] int Index = -1);
@@ -284,6 +298,13 @@ namespace FVDATASLib {
         [MethodImpl(MethodImplOptions.InternalCall)]
         new void Add([In()] [MarshalAs(UnmanagedType.Interface)] FvLine pLine, [In()] int Index = -1);
 
+        [DispIdAttribute(3)]
+        new int Count {
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [DispIdAttribute(3)]
+            get;
+        }
+
         [DispIdAttribute(4)]
         [MethodImpl(MethodImplOptions.InternalCall)]
         new void Clear([In()] int Index = -1);
@@ -388,6 +409,13 @@ namespace FVDATASLib {
         [DispIdAttribute(2)]
         [MethodImpl(MethodImplOptions.InternalCall)]
         new void Add([In()] [MarshalAs(UnmanagedType.Interface)] FvLineSegment pLineSegment, [In()] int Index = -1);
+
+        [DispIdAttribute(3)]
+        new int Count {
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [DispIdAttribute(3)]
+            get;
+        }
 
         [DispIdAttribute(4)]
         [MethodImpl(MethodImplOptions.InternalCall)]

@@ -123,9 +123,14 @@ namespace FVDATASLib
 
 		/// <summary>
 		/// Count is reachable only through an interface cast, since the class exposes no public
-		/// Count.
+		/// Count. IFvBlobResultGroup4's Count follows it.
 		/// </summary>
 		extern int IFvBlobResultGroup.Count
+		{
+			[MethodImpl(MethodImplOptions.InternalCall)]
+			get;
+		}
+		extern int IFvBlobResultGroup4.Count
 		{
 			[MethodImpl(MethodImplOptions.InternalCall)]
 			get;
@@ -199,7 +204,8 @@ namespace FVDATASLib
 		extern IFvBlobResult IFvBlobResultGroup3.Item2([In] int Index);
 		/// <summary>
 		/// IFvBlobResultGroup3 adds Add2 and Item3. No explicit block appears for
-		/// IFvBlobResultGroup4, whose extra members (Add3, Item4) are the public ones above.
+		/// IFvBlobResultGroup4: its Count stands with IFvBlobResultGroup's, and its extra members
+		/// (Add3, Item4) are the public ones above.
 		/// </summary>
 		[MethodImpl(MethodImplOptions.InternalCall)]
 		extern void IFvBlobResultGroup3.Add2([In, MarshalAs(UnmanagedType.Interface)] IFvBlobResult2 pBlobResult, [In, Optional, DefaultParameterValue(-1)] int Index);
@@ -283,8 +289,8 @@ namespace FVDATASLib
 		#region Explicit interface implementation for interface IFvCircleGroup
 		/// <summary>
 		/// Explicit implementations for IFvCircleGroup must keep matching the interface's
-		/// signatures. IFvCircleGroup2 has no block here, so its members resolve to the public
-		/// externs.
+		/// signatures. IFvCircleGroup2 has no block here; its Count follows IFvCircleGroup's,
+		/// and its other members resolve to the public externs.
 		/// </summary>
 		[MethodImpl(MethodImplOptions.InternalCall)]
 		[return: MarshalAs(UnmanagedType.Struct)]
@@ -293,6 +299,11 @@ namespace FVDATASLib
 		extern void IFvCircleGroup.Add([In, MarshalAs(UnmanagedType.Interface)] FvCircle pCircle, [In, Optional, DefaultParameterValue(-1)] int Index);
 
 		extern int IFvCircleGroup.Count
+		{
+			[MethodImpl(MethodImplOptions.InternalCall)]
+			get;
+		}
+		extern int IFvCircleGroup2.Count
 		{
 			[MethodImpl(MethodImplOptions.InternalCall)]
 			get;
@@ -385,6 +396,11 @@ namespace FVDATASLib
 		extern void IFvCountGroup.Add([In, MarshalAs(UnmanagedType.Interface)] FvCount pCount, [In, Optional, DefaultParameterValue(-1)] int Index);
 
 		extern int IFvCountGroup.Count
+		{
+			[MethodImpl(MethodImplOptions.InternalCall)]
+			get;
+		}
+		extern int IFvCountGroup2.Count
 		{
 			[MethodImpl(MethodImplOptions.InternalCall)]
 			get;
