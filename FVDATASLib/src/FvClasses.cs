@@ -13,10 +13,10 @@ namespace FVDATASLib
 	/// </summary>
 	[ComImport]
 	[Guid("706DCE84-0539-425C-A0CA-09041F477A88")]
-	[ClassInterface((short) 0)]
+	[ClassInterface(ClassInterfaceType.None)]
 	[DefaultMember("Item4")]
 	[ComSourceInterfaces("FVDATASLib._IFvBlobResultGroupEvents\0\0")]
-	[TypeLibType((short) 2)]
+	[TypeLibType(TypeLibTypeFlags.FCanCreate)]
 	public class FvBlobResultGroupClass : FvBlobResultGroup, IFvBlobResultGroup, IFvBlobResultGroup2, IFvBlobResultGroup3, IFvBlobResultGroup4, _IFvBlobResultGroupEvents_Event
 	{
 		/// <summary>
@@ -65,10 +65,9 @@ namespace FVDATASLib
 
 		/// <summary>
 		/// DispId -4 is the COM enumerator slot. The custom marshaler wraps the native IEnumVARIANT
-		/// as an IEnumerator, which lets foreach work. TypeLibFunc 1 marks it as restricted, so
-		/// scripting browsers hide it.
+		/// as an IEnumerator, which lets foreach work. FRestricted hides it from scripting browsers.
 		/// </summary>
-		[TypeLibFunc((short) 1)]
+		[TypeLibFunc(TypeLibFuncFlags.FRestricted)]
 		[DispId(-4)]
 		[MethodImpl(MethodImplOptions.InternalCall)]
 		[return: MarshalAs(UnmanagedType.CustomMarshaler, MarshalType="System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, CustomMarshalers, Version=2.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")]
@@ -141,7 +140,7 @@ namespace FVDATASLib
 		extern void IFvBlobResultGroup.SetDataIF([In] int lDataIF);
 		[MethodImpl(MethodImplOptions.InternalCall)]
 		extern void IFvBlobResultGroup._GetData([In] int Index, [In, MarshalAs(UnmanagedType.Interface)] IFvBlobResult pIFvBlobResult);
-		[TypeLibFunc((short) 1)]
+		[TypeLibFunc(TypeLibFuncFlags.FRestricted)]
 		[MethodImpl(MethodImplOptions.InternalCall)]
 		[return: MarshalAs(UnmanagedType.CustomMarshaler, MarshalType="System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, CustomMarshalers, Version=2.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")]
 		extern IEnumerator IFvBlobResultGroup.GetEnumerator();
@@ -165,7 +164,7 @@ namespace FVDATASLib
 		extern void IFvBlobResultGroup2.SetDataIF([In] int lDataIF);
 		[MethodImpl(MethodImplOptions.InternalCall)]
 		extern void IFvBlobResultGroup2._GetData([In] int Index, [In, MarshalAs(UnmanagedType.Interface)] IFvBlobResult pIFvBlobResult);
-		[TypeLibFunc((short) 1)]
+		[TypeLibFunc(TypeLibFuncFlags.FRestricted)]
 		[MethodImpl(MethodImplOptions.InternalCall)]
 		[return: MarshalAs(UnmanagedType.CustomMarshaler, MarshalType="System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, CustomMarshalers, Version=2.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")]
 		extern IEnumerator IFvBlobResultGroup2.GetEnumerator();
@@ -195,7 +194,7 @@ namespace FVDATASLib
 		extern void IFvBlobResultGroup3.SetDataIF([In] int lDataIF);
 		[MethodImpl(MethodImplOptions.InternalCall)]
 		extern void IFvBlobResultGroup3._GetData([In] int Index, [In, MarshalAs(UnmanagedType.Interface)] IFvBlobResult pIFvBlobResult);
-		[TypeLibFunc((short) 1)]
+		[TypeLibFunc(TypeLibFuncFlags.FRestricted)]
 		[MethodImpl(MethodImplOptions.InternalCall)]
 		[return: MarshalAs(UnmanagedType.CustomMarshaler, MarshalType="System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, CustomMarshalers, Version=2.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")]
 		extern IEnumerator IFvBlobResultGroup3.GetEnumerator();
@@ -219,9 +218,9 @@ namespace FVDATASLib
 	/// Wrapper for a single circle result. It only adds GetDataIF, which yields the int handle that
 	/// a group's SetDataIF consumes.
 	/// </summary>
-	[TypeLibType((short) 2)]
+	[TypeLibType(TypeLibTypeFlags.FCanCreate)]
 	[ComImport]
-	[ClassInterface((short) 0)]
+	[ClassInterface(ClassInterfaceType.None)]
 	[Guid("6ADD576E-B448-4A7A-B26D-EA305D905A7F")]
 	[ComSourceInterfaces("FVDATASLib._IFvCircleEvents\0\0")]
 	public class FvCircleClass : FvCircle, IFvCircle, _IFvCircleEvents_Event
@@ -239,8 +238,8 @@ namespace FVDATASLib
 	/// Circle group wrapper with the same Add, Clear, SetDataIF, _GetData and enumerator pattern as
 	/// the blob group. Its default member is the typed Item2.
 	/// </summary>
-	[ClassInterface((short) 0)]
-	[TypeLibType((short) 2)]
+	[ClassInterface(ClassInterfaceType.None)]
+	[TypeLibType(TypeLibTypeFlags.FCanCreate)]
 	[DefaultMember("Item2")]
 	[ComSourceInterfaces("FVDATASLib._IFvCircleGroupEvents\0\0")]
 	[Guid("1559E9B8-24F2-459E-B207-ECF02CDC205A")]
@@ -275,7 +274,7 @@ namespace FVDATASLib
 		[MethodImpl(MethodImplOptions.InternalCall)]
 		public virtual extern void _GetData([In] int Index, [In, MarshalAs(UnmanagedType.Interface)] FvCircle pIFvCircle);
 
-		[TypeLibFunc((short) 1)]
+		[TypeLibFunc(TypeLibFuncFlags.FRestricted)]
 		[DispId(-4)]
 		[return: MarshalAs(UnmanagedType.CustomMarshaler, MarshalType="System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, CustomMarshalers, Version=2.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")]
 		[MethodImpl(MethodImplOptions.InternalCall)]
@@ -314,7 +313,7 @@ namespace FVDATASLib
 		extern void IFvCircleGroup.SetDataIF([In] int lDataIF);
 		[MethodImpl(MethodImplOptions.InternalCall)]
 		extern void IFvCircleGroup._GetData([In] int Index, [In, MarshalAs(UnmanagedType.Interface)] FvCircle pIFvCircle);
-		[TypeLibFunc((short) 1)]
+		[TypeLibFunc(TypeLibFuncFlags.FRestricted)]
 		[return: MarshalAs(UnmanagedType.CustomMarshaler, MarshalType="System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, CustomMarshalers, Version=2.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")]
 		[MethodImpl(MethodImplOptions.InternalCall)]
 		extern IEnumerator IFvCircleGroup.GetEnumerator();
@@ -326,10 +325,10 @@ namespace FVDATASLib
 	/// interface FvCount, which affects only the order of the implements list.
 	/// </summary>
 	[ComImport]
-	[ClassInterface((short) 0)]
+	[ClassInterface(ClassInterfaceType.None)]
 	[ComSourceInterfaces("FVDATASLib._IFvCountEvents\0\0")]
 	[Guid("CD691F44-DE81-41FD-961C-17366267A804")]
-	[TypeLibType((short) 2)]
+	[TypeLibType(TypeLibTypeFlags.FCanCreate)]
 	public class FvCountClass : IFvCount, FvCount, _IFvCountEvents_Event
 	{
 		/// <summary>
@@ -345,9 +344,9 @@ namespace FVDATASLib
 	/// Count group wrapper with the same pattern as the circle group. Its default member Item2
 	/// returns FvCount.
 	/// </summary>
-	[TypeLibType((short) 2)]
+	[TypeLibType(TypeLibTypeFlags.FCanCreate)]
 	[Guid("0CF7468D-7DB2-44A3-8F1A-988E242D8D9B")]
-	[ClassInterface((short) 0)]
+	[ClassInterface(ClassInterfaceType.None)]
 	[DefaultMember("Item2")]
 	[ComSourceInterfaces("FVDATASLib._IFvCountGroupEvents\0\0")]
 	[ComImport]
@@ -377,7 +376,7 @@ namespace FVDATASLib
 		[MethodImpl(MethodImplOptions.InternalCall)]
 		public virtual extern void _GetData([In] int Index, [In, MarshalAs(UnmanagedType.Interface)] FvCount pIFvCount);
 
-		[TypeLibFunc((short) 1)]
+		[TypeLibFunc(TypeLibFuncFlags.FRestricted)]
 		[DispId(-4)]
 		[return: MarshalAs(UnmanagedType.CustomMarshaler, MarshalType="System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, CustomMarshalers, Version=2.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")]
 		[MethodImpl(MethodImplOptions.InternalCall)]
@@ -412,7 +411,7 @@ namespace FVDATASLib
 		[MethodImpl(MethodImplOptions.InternalCall)]
 		extern void IFvCountGroup._GetData([In] int Index, [In, MarshalAs(UnmanagedType.Interface)] FvCount pIFvCount);
 		[MethodImpl(MethodImplOptions.InternalCall)]
-		[TypeLibFunc((short) 1)]
+		[TypeLibFunc(TypeLibFuncFlags.FRestricted)]
 		[return: MarshalAs(UnmanagedType.CustomMarshaler, MarshalType="System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, CustomMarshalers, Version=2.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")]
 		extern IEnumerator IFvCountGroup.GetEnumerator();
 		#endregion
@@ -421,8 +420,8 @@ namespace FVDATASLib
 	/// <summary>
 	/// Single edge result wrapper. GetDataIF at DispId 5 returns the native int handle.
 	/// </summary>
-	[TypeLibType((short) 2)]
-	[ClassInterface((short) 0)]
+	[TypeLibType(TypeLibTypeFlags.FCanCreate)]
+	[ClassInterface(ClassInterfaceType.None)]
 	[ComSourceInterfaces("FVDATASLib._IFvEdgeResultEvents\0\0")]
 	[Guid("69EE07A2-A051-11D5-8E38-00024404787B")]
 	[ComImport]

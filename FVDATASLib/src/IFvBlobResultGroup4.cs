@@ -11,7 +11,7 @@ namespace FVDATASLib
     /// order must match the native type library, and inherited members do not add slots. Item4 is
     /// the default member, at DispId 0.
     /// </summary>
-    [ComImport, Guid("A5912E79-6D6B-40D5-A6AE-64645FDF4DA3"), DefaultMember("Item4"), TypeLibType((short) 0x1040)]
+    [ComImport, Guid("A5912E79-6D6B-40D5-A6AE-64645FDF4DA3"), DefaultMember("Item4"), TypeLibType(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable)]
     public interface IFvBlobResultGroup4 : IFvBlobResultGroup3
     {
         [MethodImpl(MethodImplOptions.InternalCall), DispId(1)]
@@ -26,7 +26,7 @@ namespace FVDATASLib
         void SetDataIF([In] int lDataIF);
         [MethodImpl(MethodImplOptions.InternalCall), DispId(6)]
         void _GetData([In] int Index, [In, MarshalAs(UnmanagedType.Interface)] IFvBlobResult pIFvBlobResult);
-        [MethodImpl(MethodImplOptions.InternalCall), TypeLibFunc(1), DispId(-4)]
+        [MethodImpl(MethodImplOptions.InternalCall), TypeLibFunc(TypeLibFuncFlags.FRestricted), DispId(-4)]
         [return: MarshalAs(UnmanagedType.CustomMarshaler, MarshalType = "System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, CustomMarshalers, Version=2.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")]
         IEnumerator GetEnumerator();
         [MethodImpl(MethodImplOptions.InternalCall), DispId(8)]

@@ -7,7 +7,7 @@ namespace FVDATASLib
     /// <summary>
     /// COM interface for a single circle result.
     /// </summary>
-    [ComImport, Guid("BFDD2691-C5C8-455A-95F1-AB1D8AB7EF94"), TypeLibType((short) 0x1040)]
+    [ComImport, Guid("BFDD2691-C5C8-455A-95F1-AB1D8AB7EF94"), TypeLibType(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable)]
     public interface IFvCircle
     {
         /// <summary>

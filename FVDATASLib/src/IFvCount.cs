@@ -7,7 +7,7 @@ namespace FVDATASLib
     /// <summary>
     /// COM interface for a single count result.
     /// </summary>
-    [ComImport, Guid("4270B163-A22E-46F6-880E-32646F5B9332"), TypeLibType((short) 0x1040)]
+    [ComImport, Guid("4270B163-A22E-46F6-880E-32646F5B9332"), TypeLibType(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable)]
     public interface IFvCount
     {
         /// <summary>

@@ -9,7 +9,7 @@ namespace FVDATASLib
     /// COM interface for a count group. Member order fixes the vtable slots and must match the
     /// native type library.
     /// </summary>
-    [ComImport, TypeLibType((short) 0x1040), Guid("562557A7-637F-4118-9DA7-390AF380F432")]
+    [ComImport, TypeLibType(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable), Guid("562557A7-637F-4118-9DA7-390AF380F432")]
     public interface IFvCountGroup : IEnumerable
     {
         [MethodImpl(MethodImplOptions.InternalCall), DispId(1)]
@@ -24,7 +24,7 @@ namespace FVDATASLib
         void SetDataIF([In] int lDataIF);
         [MethodImpl(MethodImplOptions.InternalCall), DispId(6)]
         void _GetData([In] int Index, [In, MarshalAs(UnmanagedType.Interface)] FvCount pIFvCount);
-        [MethodImpl(MethodImplOptions.InternalCall), TypeLibFunc(1), DispId(-4)]
+        [MethodImpl(MethodImplOptions.InternalCall), TypeLibFunc(TypeLibFuncFlags.FRestricted), DispId(-4)]
         [return: MarshalAs(UnmanagedType.CustomMarshaler, MarshalType = "System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, CustomMarshalers, Version=2.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")]
         IEnumerator GetEnumerator();
     }

@@ -10,7 +10,7 @@ namespace FVDATASLib
     /// Extends IFvCountGroup and redeclares the base members so vtable slots stay in order. Item2
     /// is added as the default member.
     /// </summary>
-    [ComImport, Guid("D480690F-6DBC-4391-AF99-6C66390EAAB9"), DefaultMember("Item2"), TypeLibType((short) 0x1040)]
+    [ComImport, Guid("D480690F-6DBC-4391-AF99-6C66390EAAB9"), DefaultMember("Item2"), TypeLibType(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable)]
     public interface IFvCountGroup2 : IFvCountGroup
     {
         [MethodImpl(MethodImplOptions.InternalCall), DispId(1)]
@@ -25,7 +25,7 @@ namespace FVDATASLib
         void SetDataIF([In] int lDataIF);
         [MethodImpl(MethodImplOptions.InternalCall), DispId(6)]
         void _GetData([In] int Index, [In, MarshalAs(UnmanagedType.Interface)] FvCount pIFvCount);
-        [MethodImpl(MethodImplOptions.InternalCall), DispId(-4), TypeLibFunc(1)]
+        [MethodImpl(MethodImplOptions.InternalCall), DispId(-4), TypeLibFunc(TypeLibFuncFlags.FRestricted)]
         [return: MarshalAs(UnmanagedType.CustomMarshaler, MarshalType = "System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, CustomMarshalers, Version=2.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")]
         IEnumerator GetEnumerator();
         [MethodImpl(MethodImplOptions.InternalCall), DispId(0)]

@@ -7,7 +7,7 @@ namespace FVDATASLib
     /// <summary>
     /// COM interface for a single edge result.
     /// </summary>
-    [ComImport, Guid("69EE07A1-A051-11D5-8E38-00024404787B"), TypeLibType((short) 0x1040)]
+    [ComImport, Guid("69EE07A1-A051-11D5-8E38-00024404787B"), TypeLibType(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable)]
     public interface IFvEdgeResult
     {
         /// <summary>

@@ -9,7 +9,7 @@ namespace FVDATASLib
     /// COM interface for an edge result group. Member order fixes the vtable slots and must match
     /// the native type library.
     /// </summary>
-    [ComImport, TypeLibType((short) 0x1040), Guid("702FDDB2-503B-4004-B137-3B8274D191BF")]
+    [ComImport, TypeLibType(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable), Guid("702FDDB2-503B-4004-B137-3B8274D191BF")]
     public interface IFvEdgeResultGroup : IEnumerable
     {
         [MethodImpl(MethodImplOptions.InternalCall), DispId(1)]
@@ -24,7 +24,7 @@ namespace FVDATASLib
         void SetDataIF([In] int lDataIF);
         [MethodImpl(MethodImplOptions.InternalCall), DispId(6)]
         void _GetData([In] int Index, [In, MarshalAs(UnmanagedType.Interface)] FvEdgeResult pIFvEdgeResult);
-        [MethodImpl(MethodImplOptions.InternalCall), TypeLibFunc(1), DispId(-4)]
+        [MethodImpl(MethodImplOptions.InternalCall), TypeLibFunc(TypeLibFuncFlags.FRestricted), DispId(-4)]
         [return: MarshalAs(UnmanagedType.CustomMarshaler, MarshalType = "System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, CustomMarshalers, Version=2.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")]
         IEnumerator GetEnumerator();
     }

@@ -7,7 +7,7 @@ namespace FVDATASLib
     /// <summary>
     /// COM interface for a single ellipse result.
     /// </summary>
-    [ComImport, TypeLibType((short) 0x1040), Guid("9504A34D-7545-11D5-8E38-00024404787B")]
+    [ComImport, TypeLibType(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable), Guid("9504A34D-7545-11D5-8E38-00024404787B")]
     public interface IFvEllipse
     {
         /// <summary>

@@ -9,7 +9,7 @@ namespace FVDATASLib
     /// COM interface for an ellipse group. Member order fixes the vtable slots and must match the
     /// native type library.
     /// </summary>
-    [ComImport, TypeLibType((short) 0x1040), Guid("7470BE37-FC68-4F2C-8098-38CE4CEBAA12")]
+    [ComImport, TypeLibType(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable), Guid("7470BE37-FC68-4F2C-8098-38CE4CEBAA12")]
     public interface IFvEllipseGroup : IEnumerable
     {
         [MethodImpl(MethodImplOptions.InternalCall), DispId(1)]
@@ -24,7 +24,7 @@ namespace FVDATASLib
         void SetDataIF([In] int lDataIF);
         [MethodImpl(MethodImplOptions.InternalCall), DispId(6)]
         void _GetData([In] int Index, [In, MarshalAs(UnmanagedType.Interface)] FvEllipse pIFvEllipse);
-        [MethodImpl(MethodImplOptions.InternalCall), TypeLibFunc(1), DispId(-4)]
+        [MethodImpl(MethodImplOptions.InternalCall), TypeLibFunc(TypeLibFuncFlags.FRestricted), DispId(-4)]
         [return: MarshalAs(UnmanagedType.CustomMarshaler, MarshalType = "System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, CustomMarshalers, Version=2.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")]
         IEnumerator GetEnumerator();
     }

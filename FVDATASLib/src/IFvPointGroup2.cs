@@ -11,7 +11,7 @@ namespace FVDATASLib
     /// keep matching the type library. DefaultMember makes Item2 the indexer seen by late-bound
     /// callers.
     /// </summary>
-    [ComImport, Guid("69CF86C3-8BC3-48C2-A3DF-AF66730393CC"), TypeLibType((short) 0x1040), DefaultMember("Item2")]
+    [ComImport, Guid("69CF86C3-8BC3-48C2-A3DF-AF66730393CC"), TypeLibType(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable), DefaultMember("Item2")]
     public interface IFvPointGroup2 : IFvPointGroup, IEnumerable
     {
         /// <summary>
@@ -38,7 +38,7 @@ namespace FVDATASLib
         /// DispId -4 is the standard enumerator member; the custom marshaler wraps the native
         /// IEnumVARIANT so foreach works.
         /// </summary>
-        [DispId(-4), TypeLibFunc(1), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        [DispId(-4), TypeLibFunc(TypeLibFuncFlags.FRestricted), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         [return: MarshalAs(UnmanagedType.CustomMarshaler, MarshalCookie="", MarshalType="System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, CustomMarshalers, Version=2.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")]
         new IEnumerator GetEnumerator();
         /// <summary>

@@ -8,7 +8,7 @@ namespace FVDATASLib
     /// Dispatch interface for a rectangle held by the native library; every property maps to a
     /// DispId, so renumbering breaks late-bound callers.
     /// </summary>
-    [ComImport, TypeLibType(0x1040), Guid("B6C1CA3E-26B4-450C-B048-B5698AD90A7D")]
+    [ComImport, TypeLibType(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable), Guid("B6C1CA3E-26B4-450C-B048-B5698AD90A7D")]
     public interface IFvRectangle
     {
         /// <summary>

@@ -8,7 +8,7 @@ namespace FVDATASLib
     /// Extends IFvRectangle; its properties and GetDataIF are redeclared with the same DispIds so
     /// the vtable order stays as the type library defines it.
     /// </summary>
-    [ComImport, Guid("D764A15B-518E-47E9-B1A7-4F83D6ED8827"), TypeLibType(0x1040)]
+    [ComImport, Guid("D764A15B-518E-47E9-B1A7-4F83D6ED8827"), TypeLibType(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable)]
     public interface IFvRectangle2 : IFvRectangle
     {
         [DispId(1)]

@@ -9,7 +9,7 @@ namespace FVDATASLib
     /// Indexed collection of rectangles; member order here fixes the vtable slots and must not be
     /// rearranged.
     /// </summary>
-    [ComImport, Guid("E7E15572-651A-4021-B637-194F515B98E8"), TypeLibType(0x1040)]
+    [ComImport, Guid("E7E15572-651A-4021-B637-194F515B98E8"), TypeLibType(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable)]
     public interface IFvRectangleGroup : IEnumerable
     {
         [DispId(1), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
@@ -38,7 +38,7 @@ namespace FVDATASLib
         /// </summary>
         [DispId(6), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         void _GetData([In] int Index, [In, MarshalAs(UnmanagedType.Interface)] IFvRectangle pIFvRectangle);
-        [TypeLibFunc(1), DispId(-4), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        [TypeLibFunc(TypeLibFuncFlags.FRestricted), DispId(-4), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         [return: MarshalAs(UnmanagedType.CustomMarshaler, MarshalCookie="", MarshalType="System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, CustomMarshalers, Version=2.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")]
         new IEnumerator GetEnumerator();
     }

@@ -9,7 +9,7 @@ namespace FVDATASLib
     /// Each inherited member is redeclared with new so the vtable of this interface lists them
     /// again in type-library order before Item2; removing one shifts the later slots.
     /// </summary>
-    [ComImport, Guid("DE5DC6BD-9AFF-4297-8396-F8112595EF63"), TypeLibType(0x1040)]
+    [ComImport, Guid("DE5DC6BD-9AFF-4297-8396-F8112595EF63"), TypeLibType(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable)]
     public interface IFvRectangleGroup2 : IFvRectangleGroup, IEnumerable
     {
         [DispId(1), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
@@ -25,7 +25,7 @@ namespace FVDATASLib
         new void SetDataIF([In] int lDataIF);
         [DispId(6), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         new void _GetData([In] int Index, [In, MarshalAs(UnmanagedType.Interface)] IFvRectangle pIFvRectangle);
-        [TypeLibFunc(1), DispId(-4), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        [TypeLibFunc(TypeLibFuncFlags.FRestricted), DispId(-4), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         [return: MarshalAs(UnmanagedType.CustomMarshaler, MarshalCookie="", MarshalType="System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, CustomMarshalers, Version=2.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")]
         new IEnumerator GetEnumerator();
         /// <summary>

@@ -10,7 +10,7 @@ namespace FVDATASLib
     /// Third version; DefaultMember moves the late-bound indexer to Item3. Each base member, Count
     /// included, is redeclared so that the later ones keep their vtable slots.
     /// </summary>
-    [ComImport, Guid("F7C1F4FC-D4CF-4E55-BD2F-06B570BD3D11"), TypeLibType(0x1040), DefaultMember("Item3")]
+    [ComImport, Guid("F7C1F4FC-D4CF-4E55-BD2F-06B570BD3D11"), TypeLibType(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable), DefaultMember("Item3")]
     public interface IFvRectangleGroup3 : IFvRectangleGroup2, IEnumerable
     {
         [DispId(1), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
@@ -26,7 +26,7 @@ namespace FVDATASLib
         new void SetDataIF([In] int lDataIF);
         [DispId(6), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         new void _GetData([In] int Index, [In, MarshalAs(UnmanagedType.Interface)] IFvRectangle pIFvRectangle);
-        [TypeLibFunc(1), DispId(-4), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        [TypeLibFunc(TypeLibFuncFlags.FRestricted), DispId(-4), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         [return: MarshalAs(UnmanagedType.CustomMarshaler, MarshalCookie="", MarshalType="System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, CustomMarshalers, Version=2.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")]
         new IEnumerator GetEnumerator();
         /// <summary>

@@ -8,7 +8,7 @@ namespace FVDATASLib
     /// Exposes only the native data interface as an int; all other result data is reached through
     /// the native side.
     /// </summary>
-    [ComImport, TypeLibType(0x1040), Guid("52B38CE1-970F-11D5-8E38-00024404787B")]
+    [ComImport, TypeLibType(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable), Guid("52B38CE1-970F-11D5-8E38-00024404787B")]
     public interface IFvSearchResult
     {
         [DispId(1), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]

@@ -9,7 +9,7 @@ namespace FVDATASLib
     /// Collection of search results; Add and _GetData take the coclass FvSearchResult rather than
     /// an interface.
     /// </summary>
-    [ComImport, TypeLibType(0x1040), Guid("25DC9061-F51D-4BC0-88AB-E2990592E9F1")]
+    [ComImport, TypeLibType(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable), Guid("25DC9061-F51D-4BC0-88AB-E2990592E9F1")]
     public interface IFvSearchResultGroup : IEnumerable
     {
         [DispId(1), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
@@ -34,7 +34,7 @@ namespace FVDATASLib
         /// <summary>
         /// Hidden enumerator member with DispId -4, marshaled so foreach works.
         /// </summary>
-        [TypeLibFunc(1), DispId(-4), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        [TypeLibFunc(TypeLibFuncFlags.FRestricted), DispId(-4), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         [return: MarshalAs(UnmanagedType.CustomMarshaler, MarshalCookie="", MarshalType="System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, CustomMarshalers, Version=2.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")]
         new IEnumerator GetEnumerator();
     }

@@ -9,7 +9,7 @@ namespace FVDATASLib
     /// <summary>
     /// Redeclares the base members to keep vtable order, then adds Item2 as the default member.
     /// </summary>
-    [ComImport, Guid("431FE93A-A2FD-4138-A650-C5D086699076"), TypeLibType(0x1040), DefaultMember("Item2")]
+    [ComImport, Guid("431FE93A-A2FD-4138-A650-C5D086699076"), TypeLibType(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable), DefaultMember("Item2")]
     public interface IFvSearchResultGroup2 : IFvSearchResultGroup, IEnumerable
     {
         [DispId(1), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
@@ -25,7 +25,7 @@ namespace FVDATASLib
         new void SetDataIF([In] int lDataIF);
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(6)]
         new void _GetData([In] int Index, [In, MarshalAs(UnmanagedType.Interface)] FvSearchResult pIFvSearchResult);
-        [TypeLibFunc(1), DispId(-4), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
+        [TypeLibFunc(TypeLibFuncFlags.FRestricted), DispId(-4), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         [return: MarshalAs(UnmanagedType.CustomMarshaler, MarshalCookie="", MarshalType="System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, CustomMarshalers, Version=2.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")]
         new IEnumerator GetEnumerator();
         /// <summary>

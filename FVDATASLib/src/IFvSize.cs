@@ -7,7 +7,7 @@ namespace FVDATASLib
     /// <summary>
     /// Size object exposing only its native data interface as an int.
     /// </summary>
-    [ComImport, TypeLibType(0x1040), Guid("9504A351-7545-11D5-8E38-00024404787B")]
+    [ComImport, TypeLibType(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable), Guid("9504A351-7545-11D5-8E38-00024404787B")]
     public interface IFvSize
     {
         [DispId(100), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]

@@ -27,7 +27,7 @@ namespace RalvaRia
     /// ID calls the wrong method.
     /// </summary>
     [ComImport, 
-     TypeLibType((short) 0x1040), 
+     TypeLibType(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable), 
      Guid("53850691-A891-4538-98F3-AA0B644FF8A3")]
     public interface IZenlanoHistogram
     {
@@ -110,13 +110,13 @@ namespace RalvaRia
     [ComImport, 
      Guid("DD54E498-76B4-4614-A03C-0A39AB8791B3"), 
      InterfaceType(ComInterfaceType.InterfaceIsIDispatch), 
-     TypeLibType((short) 0x1000)]
+     TypeLibType(TypeLibTypeFlags.FDispatchable)]
     public interface _IZenlanoHistogramEvents
     {
     }
 
     [ComEventInterface(typeof(_IZenlanoHistogramEvents), typeof(_IZenlanoHistogramEvents_EventProvider)), 
-     TypeLibType((short) 0x10), 
+     TypeLibType(TypeLibTypeFlags.FHidden), 
      ComVisible(false)]
     public interface _IZenlanoHistogramEvents_Event
     {
