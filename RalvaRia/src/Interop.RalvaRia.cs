@@ -125,12 +125,10 @@ namespace RalvaRia
     /// <summary>
     /// The interface the ActiveX wrapper holds: IZenlanoHistogram plus the per-channel results and
     /// the 3D graph. Its IID and dispatch numbers are not in this source, so it is declared
-    /// without ComImport. GetErrReport is declared again under the parameter name the wrapper
-    /// passes.
+    /// without ComImport.
     /// </summary>
     public interface IZenlanoHistogram2 : IZenlanoHistogram
     {
-        new void GetErrReport(out int errRep);
         void GetResult2([In] int lCh, [In, MarshalAs(UnmanagedType.IUnknown)] object pIFvResult);
         void GetResultTable2([In] int lCh, [In, MarshalAs(UnmanagedType.IUnknown)] object pIFvResult);
         void Show3DGraph([In, MarshalAs(UnmanagedType.IUnknown)] object pIZenlanoImage);
