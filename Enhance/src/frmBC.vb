@@ -11,8 +11,8 @@ Public Class frmBC
             ' Runs once on open so the main display shows the curve for the designer defaults
             ' (both sliders 0) before any scroll.
             .AxZenlanoEnhance1.InitCurveBC(Me.trbBrightness.Value, Me.trbContrast.Value)
-            .AxZenlanoEnhance1.Execute(CType(.AxZenlanoImage1, Stubs.AxHost).GetOcx, CType(.AxZenlanoImage2, Stubs.AxHost).GetOcx)
-            .AxZenlanoDisplayEx1.DrawImage(CType(.AxZenlanoImage2, Stubs.AxHost).GetOcx)
+            .AxZenlanoEnhance1.Execute(.AxZenlanoImage1.GetOcx, .AxZenlanoImage2.GetOcx)
+            .AxZenlanoDisplayEx1.DrawImage(.AxZenlanoImage2.GetOcx)
         End With
 
     End Sub
@@ -30,8 +30,8 @@ Public Class frmBC
             ' Both slider values are always passed, so the curve reflects the pair, not only the
             ' moved slider; it must be set before Execute.
             .AxZenlanoEnhance1.InitCurveBC(Me.trbBrightness.Value, Me.trbContrast.Value)
-            .AxZenlanoEnhance1.Execute(CType(.AxZenlanoImage1, Stubs.AxHost).GetOcx, CType(.AxZenlanoImage2, Stubs.AxHost).GetOcx)
-            .AxZenlanoDisplayEx1.DrawImage(CType(.AxZenlanoImage2, Stubs.AxHost).GetOcx)
+            .AxZenlanoEnhance1.Execute(.AxZenlanoImage1.GetOcx, .AxZenlanoImage2.GetOcx)
+            .AxZenlanoDisplayEx1.DrawImage(.AxZenlanoImage2.GetOcx)
         End With
 
     End Sub
@@ -41,8 +41,8 @@ Public Class frmBC
         Me.lblContrast.Text = Me.trbContrast.Value
         With frmMain
             .AxZenlanoEnhance1.InitCurveBC(Me.trbBrightness.Value, Me.trbContrast.Value)
-            .AxZenlanoEnhance1.Execute(CType(.AxZenlanoImage1, Stubs.AxHost).GetOcx, CType(.AxZenlanoImage2, Stubs.AxHost).GetOcx)
-            .AxZenlanoDisplayEx1.DrawImage(CType(.AxZenlanoImage2, Stubs.AxHost).GetOcx)
+            .AxZenlanoEnhance1.Execute(.AxZenlanoImage1.GetOcx, .AxZenlanoImage2.GetOcx)
+            .AxZenlanoDisplayEx1.DrawImage(.AxZenlanoImage2.GetOcx)
         End With
 
     End Sub
